@@ -32,7 +32,7 @@ Public Class GX_8DI8DO
         End Try
     End Sub
 
-    Private Sub GX_8DI8DO_FormClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub GX_8DI8DO_FormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         GX.Show()
     End Sub
 End Class

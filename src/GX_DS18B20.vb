@@ -17,7 +17,7 @@ Public Class GX_DS18B20
         End Try
     End Sub
 
-    Private Sub GX_DS18B20_FormClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub GX_DS18B20_FormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         GX.Show()
     End Sub
 End Class

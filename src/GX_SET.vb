@@ -22,7 +22,7 @@ Public Class GX_SET
         End Try
     End Sub
 
-    Private Sub GX_SET_FormClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosed
+    Private Sub GX_SET_FormClosing(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.FormClosing
         GX.Show()
     End Sub
 End Class
