@@ -1,7 +1,7 @@
 Public Class GX_8DI8DO
     Inherits Form
     Friend DO_(7), DI(7) As CheckBox
-    Friend WithEvents TestBT As New Button With {.Text = "Test", .Left = 240}
+    Friend WithEvents TestBT As New Button With {.Text = "Test", .Left = 200}
     Friend WithEvents Label1 As New Label With {.Top = 200, .AutoSize = True}
 
     Private Sub GX_8DI8DO_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
